@@ -9,8 +9,11 @@ Public Class CalculatorTests
             Click(overview.Rechner)
             Dim calc As Process = GetType(Bruch00).GetField("p", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(overview)
             Try
+                ' The stand-in script replaces itself with xcalc a moment after the start; Mono keeps
+                ' the first name it read, so each look takes a new Process.
+                Threading.SpinWait.SpinUntil(Function() calc.HasExited OrElse Process.GetProcessById(calc.Id).ProcessName.EndsWith("xcalc"), 5000)
                 Assert.False(calc.HasExited)
-                Assert.EndsWith("xcalc", calc.ProcessName)
+                Assert.EndsWith("xcalc", Process.GetProcessById(calc.Id).ProcessName)
             Finally
                 calc.Kill()
             End Try

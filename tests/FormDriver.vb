@@ -1,5 +1,8 @@
 Imports System.Reflection
 
+' Windows Forms runs on one thread at a time here, so the test classes take turns.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Raises the forms' own events, so that their Handles clauses run, and answers the modal MsgBox.
 ''' </summary>
@@ -12,7 +15,7 @@ Module FormDriver
     End Sub
 
     ''' <summary>Types the text into the box, presses Enter and returns what the MsgBox said.</summary>
-    Public Function Enter(box As TextBox, text As String) As String
+    Public Function Enter(box As TextBoxBase, text As String) As String
         box.Text = text
         Dim message As String = Nothing
         Dim timer As New Timer With {.Interval = 50}
