@@ -21,11 +21,11 @@ Module FormDriver
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
-                Dim box1 As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm")
-                If box1 Is Nothing Then Return
-                message = box1.GetType().GetField("msgbox_text", Hidden).GetValue(box1)
+                Dim messageBox As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm")
+                If messageBox Is Nothing Then Return
+                message = messageBox.GetType().GetField("msgbox_text", Hidden).GetValue(messageBox)
                 timer.Stop()
-                box1.Close()
+                messageBox.Close()
             End Sub
         timer.Start()
         GetType(Control).GetMethod("OnKeyPress", Hidden).Invoke(box, {New KeyPressEventArgs(ChrW(13))})
