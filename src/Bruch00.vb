@@ -22,11 +22,16 @@ Public Class Bruch00
     Private Sub Rechner_Click(sender As Object, e As EventArgs) Handles Rechner.Click
 
 
+        p?.Dispose()
         p = Process.Start("calc.exe")
 
         ' Waits until the calculator accepts input, so MainWindowHandle is set before SetWindowPos
-        ' uses it.
-        p.WaitForInputIdle()
+        ' uses it. A launcher that hands the calculator on and has already exited has no input to
+        ' wait for; its MainWindowHandle is then zero and SetWindowPos changes nothing.
+        Try
+            p.WaitForInputIdle()
+        Catch ex As InvalidOperationException
+        End Try
 
         ' -1 is HWND_TOPMOST; with SWP_NOMOVE and SWP_NOSIZE the zero position and size are
         ' ignored, so only the z-order changes.
