@@ -153,9 +153,9 @@ Public Class Bruch01
     Private Sub Eintrag7_Keypress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag7.KeyPress
         If e.KeyChar = vbCr Then
             ' 440 and 565 share only 5, and 1232 is no multiple of 5, so the five numbers share
-            ' nothing above 1. The page expects the word "kein" for this, case-sensitive, as its
-            ' prompt asks.
-            If Eintrag7.Text = "kein" Then
+            ' nothing above 1. The page takes that ggT 1, or the word "kein" that its prompt asks
+            ' for, case-sensitive.
+            If Eintrag7.Text = "kein" Or Eintrag7.Text = "1" Then
                 MsgBox("Richtig")
                 Eintrag7.ReadOnly = True
             ElseIf Eintrag7.Text = "" Then

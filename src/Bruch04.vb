@@ -181,6 +181,7 @@ Public Class Bruch04
             ' 3/4 * 12 = 36/4 = 9.
             If Eintrag1.Text = "9" Then
                 MsgBox("Richtig")
+                Eintrag1.ReadOnly = True
             ElseIf Eintrag1.Text = "" Then
                 ' Empty input only shows a hint, and the box stays open for another try.
                 MsgBox("Bitte eíne Eingabe machen!")
@@ -202,6 +203,7 @@ Public Class Bruch04
             ' 174 * 13/29 = 6 * 13 = 78.
             If Eintrag5.Text = "78" Then
                 MsgBox("Richtig")
+                Eintrag5.ReadOnly = True
             ElseIf Eintrag5.Text = "" Then
                 MsgBox("Bitte eíne Eingabe machen!")
             Else
@@ -268,6 +270,7 @@ Public Class Bruch04
             ' 4 69/94 * 2 10/89 = 445/94 * 188/89 = 5 * 2 = 10.
             If Eintrag19.Text = "10" Then
                 MsgBox("Richtig")
+                Eintrag19.ReadOnly = True
             ElseIf Eintrag19.Text = "" Then
                 MsgBox("Bitte eíne Eingabe machen!")
             Else

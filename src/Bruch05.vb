@@ -250,6 +250,7 @@ Public Class Bruch05
             ' 13 1/2 : 4 1/2 = 27/2 : 9/2 = 3. This is a single digit, which matches MaxLength 1.
             If Eintrag15.Text = "3" Then
                 antwort = MsgBox("Richtig")
+                Eintrag15.ReadOnly = "True"
             ElseIf Eintrag15.Text = "" Then
                 antwort = MsgBox("Bitte eíne Eingabe machen!")
             Else

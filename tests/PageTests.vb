@@ -14,11 +14,10 @@ Public Class PageTests
 
     ''' <summary>
     ''' Each row is a task label, its answer box, the right answer and the solution button that a
-    ''' wrong answer shows. An empty answer leaves the box editable; a right one locks it, except in
-    ''' the boxes named in staysEditable; a wrong one writes the right answer in, locks the box and
-    ''' shows the solution button.
+    ''' wrong answer shows. An empty answer leaves the box editable; a right one locks it; a wrong
+    ''' one writes the right answer in, locks the box and shows the solution button.
     ''' </summary>
-    Private Shared Sub CheckAnswers(Of T As {Form, New})(tasks As String(,), ParamArray staysEditable As String())
+    Private Shared Sub CheckAnswers(Of T As {Form, New})(tasks As String(,))
         Using page As New T()
             page.Show()
             For i As Integer = 0 To tasks.GetUpperBound(0)
@@ -27,7 +26,7 @@ Public Class PageTests
                 Assert.Equal(Leer, Enter(box, ""))
                 Assert.False(box.ReadOnly, tasks(i, 1))
                 Assert.Equal(Richtig, Enter(box, tasks(i, 2)))
-                Assert.Equal(Not staysEditable.Contains(tasks(i, 1)), box.ReadOnly)
+                Assert.True(box.ReadOnly, tasks(i, 1))
                 Assert.False(Find(page, tasks(i, 3)).Visible, tasks(i, 3))
             Next
         End Using
@@ -98,6 +97,12 @@ Public Class PageTests
             {"Aufgabe13", "Eintrag5", "3", "Loesung5"},
             {"Aufgabe15", "Eintrag7", "kein", "Loesung7"},
             {"Aufgabe17", "Eintrag9", "36", "Loesung9"}})
+        ' The prompt's "kein" stands for the ggT 1, which counts as right too.
+        Using page As New Bruch01()
+            page.Show()
+            Click(page.Aufgabe15)
+            Assert.Equal(Richtig, Enter(page.Eintrag7, "1"))
+        End Using
     End Sub
 
     <Fact>
@@ -128,8 +133,7 @@ Public Class PageTests
             {"Aufgabe3b", "Eintrag19", "10", "Loesung3b"},
             {"Aufgabe39", "Eintrag24", "5", "Loesung5"},
             {"Aufgabe41", "Eintrag27", "1", "Loesung7"},
-            {"Aufgabe43", "Eintrag29", "1", "Loesung9"}},
-            "Eintrag1", "Eintrag5", "Eintrag19")
+            {"Aufgabe43", "Eintrag29", "1", "Loesung9"}})
     End Sub
 
     ''' <summary>
@@ -157,8 +161,7 @@ Public Class PageTests
             {"Aufgabe46", "Eintrag12", "10", "Loesung3"},
             {"Aufgabe47", "Eintrag15", "3", "Loesung4"},
             {"Aufgabe48", "Eintrag18", "72", "Loesung5"},
-            {"Aufgabe49", "Eintrag22", "290", "Loesung6"}},
-            "Eintrag15")
+            {"Aufgabe49", "Eintrag22", "290", "Loesung6"}})
     End Sub
 
     <Fact>
