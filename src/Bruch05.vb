@@ -21,11 +21,9 @@ Public Class Bruch05
         ' Worked: 3/5 - 5/7 + 7/9 = (189 - 225 + 245)/315 = 209/315, so the reciprocal is 315/209
         ' and Eintrag3 expects "315".
         Text1.Text = "Bilden Sie den Kehrwert von:" & Chr(10) & Chr(10) & "  3     5     7" & Chr(10) & " --- -  --- + --- = ------   " & Chr(10) & "  5     7     9       209 "
-        ' Assigning the string "False" to a Boolean property relies on implicit conversion and
-        ' compiles only with Option Strict Off. Disabling the label means each exercise is
-        ' revealed only once.
-        Aufgabe44.Enabled = "False"
-        Eintrag3.Visible = "True"
+        ' Disabling the label means each exercise is revealed only once.
+        Aufgabe44.Enabled = False
+        Eintrag3.Visible = True
         Eintrag3.Focus()
 
         a = 0
@@ -35,9 +33,9 @@ Public Class Bruch05
     Private Sub Aufgabe45_Click(sender As Object, e As EventArgs) Handles Aufgabe45.Click
 
         Text2.Text = "  8   " & Chr(10) & " ---- : 4 " & Chr(10) & " 13          "
-        Aufgabe45.Enabled = "False"
+        Aufgabe45.Enabled = False
         ' Exercises without an input box show the solution button straight away instead.
-        Loesung2.Visible = "True"
+        Loesung2.Visible = True
         Loesung2.Focus()
 
         a = 0
@@ -47,8 +45,8 @@ Public Class Bruch05
     Private Sub Aufgabe45a_Click(sender As Object, e As EventArgs) Handles Aufgabe45a.Click
 
         Text45a.Text = "  46               2" & Chr(10) & " ----- : 69 = ------  " & Chr(10) & "  71 "
-        Aufgabe45a.Enabled = "False"
-        Eintrag8.Visible = "True"
+        Aufgabe45a.Enabled = False
+        Eintrag8.Visible = True
         Eintrag8.Focus()
 
         a = 0
@@ -58,8 +56,8 @@ Public Class Bruch05
     Private Sub Aufgabe45b_Click(sender As Object, e As EventArgs) Handles Aufgabe45b.Click
 
         Text44b.Text = "       1 " & Chr(10) & "10 ---- : 58 " & Chr(10) & "      26            "
-        Aufgabe45b.Enabled = "False"
-        Loesung2b.Visible = "True"
+        Aufgabe45b.Enabled = False
+        Loesung2b.Visible = True
         Loesung2b.Focus()
 
         a = 0
@@ -68,8 +66,8 @@ Public Class Bruch05
     Private Sub Aufgabe46_Click(sender As Object, e As EventArgs) Handles Aufgabe46.Click
 
         Text3.Text = " 21     42        7" & Chr(10) & "----- : ----- = -----    " & Chr(10) & " 65     91  "
-        Aufgabe46.Enabled = "False"
-        Eintrag12.Visible = "True"
+        Aufgabe46.Enabled = False
+        Eintrag12.Visible = True
         Eintrag12.Focus()
 
         a = 0
@@ -79,8 +77,8 @@ Public Class Bruch05
     Private Sub Aufgabe46a_Click(sender As Object, e As EventArgs) Handles Aufgabe46a.Click
 
         Text3a.Text = "  114       418 " & Chr(10) & "-------- : --------- " & Chr(10) & "  287      2583       "
-        Aufgabe46a.Enabled = "False"
-        Loesung3a.Visible = "True"
+        Aufgabe46a.Enabled = False
+        Loesung3a.Visible = True
         Loesung3a.Focus()
 
         a = 0
@@ -89,8 +87,8 @@ Public Class Bruch05
     Private Sub Aufgabe47_Click(sender As Object, e As EventArgs) Handles Aufgabe47.Click
 
         ' This reveal leaves Text4 unchanged; the answer goes into Eintrag15 beside it.
-        Aufgabe47.Enabled = "False"
-        Eintrag15.Visible = "True"
+        Aufgabe47.Enabled = False
+        Eintrag15.Visible = True
         Eintrag15.Focus()
 
         a = 0
@@ -99,8 +97,8 @@ Public Class Bruch05
 
     Private Sub Aufgabe47a_Click(sender As Object, e As EventArgs) Handles Aufgabe47a.Click
 
-        Aufgabe47a.Enabled = "False"
-        Loesung4a.Visible = "True"
+        Aufgabe47a.Enabled = False
+        Loesung4a.Visible = True
         Loesung4a.Focus()
 
         a = 0
@@ -110,8 +108,8 @@ Public Class Bruch05
     Private Sub Aufgabe48_Click(sender As Object, e As EventArgs) Handles Aufgabe48.Click
 
         Text5.Text = "       25          26      385 " & Chr(10) & " 66 ----- : 12 ----- = ------" & Chr(10) & "       36          55 "
-        Aufgabe48.Enabled = "False"
-        Eintrag18.Visible = "True"
+        Aufgabe48.Enabled = False
+        Eintrag18.Visible = True
         Eintrag18.Focus()
 
         a = 0
@@ -121,8 +119,8 @@ Public Class Bruch05
     Private Sub Aufgabe48aClick(sender As Object, e As EventArgs) Handles Aufgabe48a.Click
 
         Text5a.Text = "         27            55" & Chr(10) & "207 ------- : 55 ------ " & Chr(10) & "        184           69        "
-        Aufgabe48a.Enabled = "False"
-        Loesung5a.Visible = "True"
+        Aufgabe48a.Enabled = False
+        Loesung5a.Visible = True
         Loesung5a.Focus()
 
         a = 0
@@ -132,8 +130,8 @@ Public Class Bruch05
     Private Sub Aufgabe49_Click(sender As Object, e As EventArgs) Handles Aufgabe49.Click
 
         Text6.Text = "   2         1     " & Chr(10) & "  --- + 3 ----" & Chr(10) & "   5         4          219" & Chr(10) & "----------------- = ------ " & Chr(10) & "     1         2  " & Chr(10) & " 9 ---- - 4 ----  " & Chr(10) & "     2         3  "
-        Aufgabe49.Enabled = "False"
-        Eintrag22.Visible = "True"
+        Aufgabe49.Enabled = False
+        Eintrag22.Visible = True
         Eintrag22.Focus()
 
         a = 0
@@ -143,8 +141,8 @@ Public Class Bruch05
     Private Sub Aufgabe50_Click(sender As Object, e As EventArgs) Handles Aufgabe50.Click
 
         Text7.Text = "    5            1            3" & Chr(10) & "1 ---- * 10 ---- + 42 ---- : 6" & Chr(10) & "   12           2            8" & Chr(10) & "------------------------------------- " & Chr(10) & "      1         3        17          1        " & Chr(10) & "66 ---- : 3 ---- - 3 ----- * 1 -----  " & Chr(10) & "      4         4         20        14 "
-        Aufgabe50.Enabled = "False"
-        Loesung7.Visible = "True"
+        Aufgabe50.Enabled = False
+        Loesung7.Visible = True
         Loesung7.Focus()
 
         a = 0
@@ -170,14 +168,13 @@ Public Class Bruch05
     End Sub
 
     Private Sub Eintrag3_Keypress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag3.KeyPress
-        Dim antwort As Integer
 
         If (e.KeyChar = ChrW(13)) Then
             ' The check is an exact string match, so "0315" or " 315" counts as wrong. MaxLength 3
             ' fits the three digits of the answer. Only Enter triggers a check.
             If Eintrag3.Text = "315" Then
-                antwort = MsgBox("Richtig")
-                Eintrag3.ReadOnly = "True"
+                MsgBox("Richtig")
+                Eintrag3.ReadOnly = True
 
             ElseIf Eintrag3.Text = "" Then
                 MsgBox("Bitte eíne Eingabe machen!")
@@ -185,10 +182,10 @@ Public Class Bruch05
                 ' On a wrong answer the correct value is filled in, the box is locked and the
                 ' solution button appears. An empty entry only prompts and leaves the box
                 ' editable.
-                antwort = MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
+                MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
                 Eintrag3.Text = "315"
-                Eintrag3.ReadOnly = "True"
-                Loesung1.Visible = "True"
+                Eintrag3.ReadOnly = True
+                Loesung1.Visible = True
                 Loesung1.Focus()
 
                 a = 1
@@ -198,22 +195,21 @@ Public Class Bruch05
     End Sub
 
     Private Sub Eintrag8_Keypress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag8.KeyPress
-        Dim antwort As Integer
 
         If (e.KeyChar = ChrW(13)) Then
             ' 46/71 : 69 = 46/(71 * 69) = 2/213 after cancelling 23, so the box holds the
             ' denominator 213.
             If Eintrag8.Text = "213" Then
-                antwort = MsgBox("Richtig")
-                Eintrag8.ReadOnly = "True"
+                MsgBox("Richtig")
+                Eintrag8.ReadOnly = True
 
             ElseIf Eintrag8.Text = "" Then
-                antwort = MsgBox("Bitte eíne Eingabe machen!")
+                MsgBox("Bitte eíne Eingabe machen!")
             Else
-                antwort = MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
+                MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
                 Eintrag8.Text = "213"
-                Eintrag8.ReadOnly = "True"
-                Loesung2a.Visible = "True"
+                Eintrag8.ReadOnly = True
+                Loesung2a.Visible = True
                 Loesung2a.Focus()
             End If
         End If
@@ -221,21 +217,20 @@ Public Class Bruch05
     End Sub
 
     Private Sub Eintrag12_Keypress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag12.KeyPress
-        Dim antwort As Integer
 
         If (e.KeyChar = ChrW(13)) Then
             ' 21/65 : 42/91 = (21 * 91)/(65 * 42) = 7/10, so the expected denominator is 10.
             If Eintrag12.Text = "10" Then
-                antwort = MsgBox("Richtig")
-                Eintrag12.ReadOnly = "True"
+                MsgBox("Richtig")
+                Eintrag12.ReadOnly = True
 
             ElseIf Eintrag12.Text = "" Then
-                antwort = MsgBox("Bitte eíne Eingabe machen!")
+                MsgBox("Bitte eíne Eingabe machen!")
             Else
-                antwort = MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
+                MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
                 Eintrag12.Text = "10"
-                Eintrag12.ReadOnly = "True"
-                Loesung3.Visible = "True"
+                Eintrag12.ReadOnly = True
+                Loesung3.Visible = True
                 Loesung3.Focus()
             End If
 
@@ -244,20 +239,19 @@ Public Class Bruch05
     End Sub
 
     Private Sub Eintrag15_Keypress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag15.KeyPress
-        Dim antwort As Integer
 
         If (e.KeyChar = ChrW(13)) Then
             ' 13 1/2 : 4 1/2 = 27/2 : 9/2 = 3. This is a single digit, which matches MaxLength 1.
             If Eintrag15.Text = "3" Then
-                antwort = MsgBox("Richtig")
-                Eintrag15.ReadOnly = "True"
+                MsgBox("Richtig")
+                Eintrag15.ReadOnly = True
             ElseIf Eintrag15.Text = "" Then
-                antwort = MsgBox("Bitte eíne Eingabe machen!")
+                MsgBox("Bitte eíne Eingabe machen!")
             Else
-                antwort = MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
+                MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
                 Eintrag15.Text = "3"
-                Eintrag15.ReadOnly = "True"
-                Loesung4.Visible = "True"
+                Eintrag15.ReadOnly = True
+                Loesung4.Visible = True
                 Loesung4.Focus()
             End If
 
@@ -265,21 +259,20 @@ Public Class Bruch05
     End Sub
 
     Private Sub Eintrag18_Keypress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag18.KeyPress
-        Dim antwort As Integer
 
         If (e.KeyChar = ChrW(13)) Then
             ' 66 25/36 : 12 26/55 = 2401/36 * 55/686 = 385/72, so the box takes the denominator 72
             ' under the shown 385.
             If Eintrag18.Text = "72" Then
-                antwort = MsgBox("Richtig")
-                Eintrag18.ReadOnly = "True"
+                MsgBox("Richtig")
+                Eintrag18.ReadOnly = True
             ElseIf Eintrag18.Text = "" Then
-                antwort = MsgBox("Bitte eíne Eingabe machen!")
+                MsgBox("Bitte eíne Eingabe machen!")
             Else
-                antwort = MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
+                MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
                 Eintrag18.Text = "72"
-                Eintrag18.ReadOnly = "True"
-                Loesung5.Visible = "True"
+                Eintrag18.ReadOnly = True
+                Loesung5.Visible = True
                 Loesung5.Focus()
             End If
 
@@ -287,21 +280,20 @@ Public Class Bruch05
     End Sub
 
     Private Sub Eintrag22_Keypress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag22.KeyPress
-        Dim antwort As Integer
 
         If (e.KeyChar = ChrW(13)) Then
             ' The numerator 2/5 + 13/4 = 73/20 and the denominator 19/2 - 14/3 = 29/6. Then 73/20
             ' * 6/29 = 219/290, so the box takes 290.
             If Eintrag22.Text = "290" Then
-                antwort = MsgBox("Richtig")
-                Eintrag22.ReadOnly = "True"
+                MsgBox("Richtig")
+                Eintrag22.ReadOnly = True
             ElseIf Eintrag22.Text = "" Then
-                antwort = MsgBox("Bitte eíne Eingabe machen!")
+                MsgBox("Bitte eíne Eingabe machen!")
             Else
-                antwort = MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
+                MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
                 Eintrag22.Text = "290"
-                Eintrag22.ReadOnly = "True"
-                Loesung6.Visible = "True"
+                Eintrag22.ReadOnly = True
+                Loesung6.Visible = True
                 Loesung6.Focus()
             End If
 
