@@ -142,7 +142,7 @@ Public Class Bruch02
                 MsgBox("Bitte eíne Eingabe machen!")
             Else
                 MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
-                Eintrag3.Text = "41"
+                Eintrag3.Text = RichtigeEingabe
                 Eintrag3.ReadOnly = True
                 ' The solution button appears only after a wrong answer. A correct one leaves it
                 ' hidden.
@@ -170,7 +170,7 @@ Public Class Bruch02
                 MsgBox("Bitte eíne Eingabe machen!")
             Else
                 MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
-                Eintrag8.Text = "252"
+                Eintrag8.Text = RichtigeEingabe
                 Eintrag8.ReadOnly = True
                 Loesung4.Visible = True
                 Loesung4.Focus()
@@ -195,7 +195,7 @@ Public Class Bruch02
                 MsgBox("Bitte eíne Eingabe machen!")
             Else
                 MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
-                Eintrag12.Text = "24"
+                Eintrag12.Text = RichtigeEingabe
                 Eintrag12.ReadOnly = True
                 Loesung6.Visible = True
                 Loesung6.Focus()
@@ -220,7 +220,7 @@ Public Class Bruch02
                 MsgBox("Bitte eíne Eingabe machen!")
             Else
                 MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
-                Eintrag16.Text = "5005"
+                Eintrag16.Text = RichtigeEingabe
                 Eintrag16.ReadOnly = True
                 Loesung8.Visible = True
                 Loesung8.Focus()
@@ -244,7 +244,7 @@ Public Class Bruch02
                 MsgBox("Bitte eíne Eingabe machen!")
             Else
                 MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
-                Eintrag20.Text = "504"
+                Eintrag20.Text = RichtigeEingabe
                 Eintrag20.ReadOnly = True
                 Loesung10.Visible = True
                 Loesung10.Focus()
