@@ -12,7 +12,7 @@ Public Class Bruch0
     Public Const SWP_NOSIZE As Integer = 1
     Public Const SWP_NOMOVE As Integer = 2
 
-    Private a As Integer
+    Private fehler As Integer
 
     <DllImport("user32.dll", EntryPoint:="SetWindowPos", SetLastError:=True)> _
     Private Shared Function SetWindowPos(ByVal hWnd As IntPtr, ByVal hWndInsertAfter As IntPtr, ByVal X As Integer, ByVal Y As Integer, ByVal cx As Integer, ByVal cy As Integer, ByVal uFlags As UInteger) As Boolean
@@ -25,7 +25,7 @@ Public Class Bruch0
         Aufgabe1.Enabled = False
         Eintrag1.Visible = True
         Eintrag1.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe1a_Click(sender As Object, e As EventArgs) Handles Aufgabe1a.Click
@@ -34,7 +34,7 @@ Public Class Bruch0
         Aufgabe1a.Enabled = False
         Loesung1a.Visible = True
         Loesung1a.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe1b_Click(sender As Object, e As EventArgs) Handles Aufgabe1b.Click
@@ -42,7 +42,7 @@ Public Class Bruch0
         Aufgabe1b.Enabled = False
         Eintrag3.Visible = True
         Eintrag3.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe1c_Click(sender As Object, e As EventArgs) Handles Aufgabe1c.Click
@@ -50,7 +50,7 @@ Public Class Bruch0
         Aufgabe1c.Enabled = False
         Loesung1c.Visible = True
         Loesung1c.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe2_Click(sender As Object, e As EventArgs) Handles Aufgabe2.Click
@@ -58,7 +58,7 @@ Public Class Bruch0
         Aufgabe2.Enabled = False
         Eintrag5.Visible = True
         Eintrag5.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe2a_Click(sender As Object, e As EventArgs) Handles Aufgabe2a.Click
@@ -66,7 +66,7 @@ Public Class Bruch0
         Aufgabe2a.Enabled = False
         Loesung2a.Visible = True
         Loesung2a.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe2b_Click(sender As Object, e As EventArgs) Handles Aufgabe2b.Click
@@ -74,7 +74,7 @@ Public Class Bruch0
         Aufgabe2b.Enabled = False
         Eintrag7.Visible = True
         Eintrag7.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe2c_Click(sender As Object, e As EventArgs) Handles Aufgabe2c.Click
@@ -82,7 +82,7 @@ Public Class Bruch0
         Aufgabe2c.Enabled = False
         Loesung2c.Visible = True
         Loesung2c.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe2d_Click(sender As Object, e As EventArgs) Handles Aufgabe2d.Click
@@ -90,7 +90,7 @@ Public Class Bruch0
         Aufgabe2d.Enabled = False
         Eintrag9.Visible = True
         Eintrag9.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe3_Click(sender As Object, e As EventArgs) Handles Aufgabe3.Click

@@ -41,7 +41,7 @@ Public Class Bruch00
 
 
 
-    Dim a As Integer
+    Dim fehler As Integer
 
     Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
         Bruch0.Visible = True

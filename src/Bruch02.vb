@@ -10,7 +10,7 @@ Public Class Bruch02
     Public Const SWP_NOSIZE As Integer = &H1
     Public Const SWP_NOMOVE As Integer = &H2
 
-    Dim a As Integer
+    Dim fehler As Integer
 
     <DllImport("user32.dll", SetLastError:=True)>
     Private Shared Function SetWindowPos(hWnd As IntPtr, hWndInsertAfter As IntPtr, X As Integer, Y As Integer, cx As Integer, cy As Integer, uFlags As UInteger) As Boolean
@@ -26,7 +26,7 @@ Public Class Bruch02
         Aufgabe18.Enabled = False
         Loesung1.Visible = True
         Loesung1.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe19_Click(sender As Object, e As EventArgs) Handles Aufgabe19.Click
@@ -36,7 +36,7 @@ Public Class Bruch02
         Eintrag3.Visible = True
         ' Focus goes to the box so the pupil can type and press Enter at once.
         Eintrag3.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe20_Click(sender As Object, e As EventArgs) Handles Aufgabe20.Click
@@ -44,7 +44,7 @@ Public Class Bruch02
         Aufgabe20.Enabled = False
         Loesung3.Visible = True
         Loesung3.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe21_Click(sender As Object, e As EventArgs) Handles Aufgabe21.Click
@@ -52,7 +52,7 @@ Public Class Bruch02
         Aufgabe21.Enabled = False
         Eintrag8.Visible = True
         Eintrag8.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe22_Click(sender As Object, e As EventArgs) Handles Aufgabe22.Click
@@ -60,7 +60,7 @@ Public Class Bruch02
         Aufgabe22.Enabled = False
         Loesung5.Visible = True
         Loesung5.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe23_Click(sender As Object, e As EventArgs) Handles Aufgabe23.Click
@@ -68,7 +68,7 @@ Public Class Bruch02
         Aufgabe23.Enabled = False
         Eintrag12.Visible = True
         Eintrag12.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe24_Click(sender As Object, e As EventArgs) Handles Aufgabe24.Click
@@ -76,7 +76,7 @@ Public Class Bruch02
         Aufgabe24.Enabled = False
         Loesung7.Visible = True
         Loesung7.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe25_Click(sender As Object, e As EventArgs) Handles Aufgabe25.Click
@@ -84,7 +84,7 @@ Public Class Bruch02
         Aufgabe25.Enabled = False
         Eintrag16.Visible = True
         Eintrag16.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe26_Click(sender As Object, e As EventArgs) Handles Aufgabe26.Click
@@ -92,7 +92,7 @@ Public Class Bruch02
         Aufgabe26.Enabled = False
         Loesung9.Visible = True
         Loesung9.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe27_Click(sender As Object, e As EventArgs) Handles Aufgabe27.Click
@@ -100,7 +100,7 @@ Public Class Bruch02
         Aufgabe27.Enabled = False
         Eintrag20.Visible = True
         Eintrag20.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     ''' <summary>
@@ -148,7 +148,7 @@ Public Class Bruch02
                 ' hidden.
                 Loesung2.Visible = True
                 Loesung2.Focus()
-                a = 1
+                fehler = 1
             End If
         End If
     End Sub

@@ -19,25 +19,25 @@ Public Class Bruch04
     Public Const SWP_NOSIZE As Integer = &H1
     Public Const SWP_NOMOVE As Integer = &H2
     ''' <summary>
-    ''' a is shared by every exercise on this page. Most opening clicks set it to 0, and a wrong
-    ''' answer in Eintrag1, 5, 14 or 19 sets it to 1. Only the handler for Eintrag9 reads it, and
-    ''' the clicks on Aufgabe41, 42 and 43 leave it unchanged.
+    ''' fehler is shared by every exercise on this page. Most opening clicks set it to 0, and a
+    ''' wrong answer in Eintrag1, 5, 14 or 19 sets it to 1. Only the handler for Eintrag9 reads it,
+    ''' and the clicks on Aufgabe41, 42 and 43 leave it unchanged.
     ''' </summary>
-    Dim a As Integer
+    Dim fehler As Integer
     Private Sub Aufgabe35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe35.Click
-        ' Disabling the label stops a second click from resetting a or moving the focus back to
-        ' the box.
+        ' Disabling the label stops a second click from resetting fehler or moving the focus back
+        ' to the box.
         Aufgabe35.Enabled = False
         Eintrag1.Visible = True
         Eintrag1.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe1b_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe1b.Click
         Aufgabe1b.Enabled = False
         Eintrag5.Visible = True
         Eintrag5.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe1a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe1a.Click
@@ -47,7 +47,7 @@ Public Class Bruch04
         Aufgabe1a.Enabled = False
         Loesung1a.Visible = True
         Loesung1a.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe2.Click
@@ -55,7 +55,7 @@ Public Class Bruch04
         Aufgabe2.Enabled = False
         Loesung2.Visible = True
         Loesung2.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
 
@@ -66,7 +66,7 @@ Public Class Bruch04
         Aufgabe2a.Enabled = False
         Eintrag9.Visible = True
         Eintrag9.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe2b_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe2b.Click
@@ -74,7 +74,7 @@ Public Class Bruch04
         Aufgabe2b.Enabled = False
         Loesung2b.Visible = True
         Loesung2b.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe3.Click
@@ -84,7 +84,7 @@ Public Class Bruch04
         Aufgabe3.Enabled = False
         Eintrag14.Visible = True
         Eintrag14.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe3a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe3a.Click
@@ -92,21 +92,21 @@ Public Class Bruch04
         Aufgabe3a.Enabled = False
         Loesung3a.Visible = True
         Loesung3a.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe3b_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe3b.Click
         Aufgabe3b.Enabled = False
         Eintrag19.Visible = True
         Eintrag19.Focus()
-        a = 0
+        fehler = 0
     End Sub
     Private Sub Aufgabe38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe38.Click
         Text4.Text = "3      5       2      7       " & vbLf & "-- * ----- * ---- * --- " & vbLf & "8     14      3     15"
         Aufgabe38.Enabled = False
         Loesung4.Visible = True
         Loesung4.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe39.Click
@@ -116,7 +116,7 @@ Public Class Bruch04
         Aufgabe39.Enabled = False
         Eintrag24.Visible = True
         Eintrag24.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe40.Click
@@ -124,11 +124,11 @@ Public Class Bruch04
         Aufgabe40.Enabled = False
         Loesung6.Visible = True
         Loesung6.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe41.Click
-        ' Unlike most opening clicks, this one does not reset a.
+        ' Unlike most opening clicks, this one does not reset fehler.
         Aufgabe41.Enabled = False
         Eintrag27.Visible = True
         Eintrag27.Focus()
@@ -150,7 +150,7 @@ Public Class Bruch04
         Aufgabe44.Enabled = False
         Loesung10.Visible = True
         Loesung10.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Label22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label22.Click
@@ -193,7 +193,7 @@ Public Class Bruch04
                 Eintrag1.ReadOnly = True
                 Loesung1.Visible = True
                 Loesung1.Focus()
-                a = 1
+                fehler = 1
             End If
         End If
     End Sub
@@ -212,7 +212,7 @@ Public Class Bruch04
                 Eintrag5.ReadOnly = True
                 Loesung1b.Visible = True
                 Loesung1b.Focus()
-                a = 1
+                fehler = 1
             End If
 
         End If
@@ -220,13 +220,13 @@ Public Class Bruch04
 
     Private Sub Eintrag9_Keypress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag9.KeyPress
         If e.KeyChar = Chr(13) Then
-            ' Which branch a correct 45 takes depends on a, and any other exercise may have
-            ' changed a since Aufgabe2a was opened. With a = 1, the solution button Loesung2a is
-            ' shown as well.
-            If Eintrag9.Text = "45" And a <> 1 Then
+            ' Which branch a correct 45 takes depends on fehler, and any other exercise may have
+            ' changed fehler since Aufgabe2a was opened. With fehler = 1, the solution button
+            ' Loesung2a is shown as well.
+            If Eintrag9.Text = "45" And fehler <> 1 Then
                 MsgBox("Richtig")
                 Eintrag9.ReadOnly = True
-            ElseIf Eintrag9.Text = "45" And a = 1 Then
+            ElseIf Eintrag9.Text = "45" And fehler = 1 Then
                 MsgBox("Richtig")
                 Eintrag9.ReadOnly = True
                 Loesung2a.Visible = True
@@ -259,7 +259,7 @@ Public Class Bruch04
                 Eintrag14.ReadOnly = True
                 Loesung3.Visible = True
                 Loesung3.Focus()
-                a = 1
+                fehler = 1
             End If
 
         End If
@@ -279,7 +279,7 @@ Public Class Bruch04
                 Eintrag19.ReadOnly = True
                 Loesung3b.Visible = True
                 Loesung3b.Focus()
-                a = 1
+                fehler = 1
             End If
 
         End If

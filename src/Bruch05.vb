@@ -8,7 +8,7 @@ Public Class Bruch05
     Private p As Process
     Public Const SWP_NOSIZE As Integer = &H1
     Public Const SWP_NOMOVE As Integer = &H2
-    Private a As Integer
+    Private fehler As Integer
 
     <DllImport("user32.dll", SetLastError:=True)>
     Private Shared Function SetWindowPos(ByVal hWnd As IntPtr, ByVal hWndInsertAfter As IntPtr, ByVal X As Integer, ByVal Y As Integer, ByVal cx As Integer, ByVal cy As Integer, ByVal uFlags As UInteger) As Boolean
@@ -26,7 +26,7 @@ Public Class Bruch05
         Eintrag3.Visible = True
         Eintrag3.Focus()
 
-        a = 0
+        fehler = 0
 
     End Sub
 
@@ -38,7 +38,7 @@ Public Class Bruch05
         Loesung2.Visible = True
         Loesung2.Focus()
 
-        a = 0
+        fehler = 0
 
     End Sub
 
@@ -49,7 +49,7 @@ Public Class Bruch05
         Eintrag8.Visible = True
         Eintrag8.Focus()
 
-        a = 0
+        fehler = 0
 
     End Sub
 
@@ -60,7 +60,7 @@ Public Class Bruch05
         Loesung2b.Visible = True
         Loesung2b.Focus()
 
-        a = 0
+        fehler = 0
 
     End Sub
     Private Sub Aufgabe46_Click(sender As Object, e As EventArgs) Handles Aufgabe46.Click
@@ -70,7 +70,7 @@ Public Class Bruch05
         Eintrag12.Visible = True
         Eintrag12.Focus()
 
-        a = 0
+        fehler = 0
 
     End Sub
 
@@ -81,7 +81,7 @@ Public Class Bruch05
         Loesung3a.Visible = True
         Loesung3a.Focus()
 
-        a = 0
+        fehler = 0
 
     End Sub
     Private Sub Aufgabe47_Click(sender As Object, e As EventArgs) Handles Aufgabe47.Click
@@ -91,7 +91,7 @@ Public Class Bruch05
         Eintrag15.Visible = True
         Eintrag15.Focus()
 
-        a = 0
+        fehler = 0
 
     End Sub
 
@@ -101,7 +101,7 @@ Public Class Bruch05
         Loesung4a.Visible = True
         Loesung4a.Focus()
 
-        a = 0
+        fehler = 0
 
     End Sub
 
@@ -112,7 +112,7 @@ Public Class Bruch05
         Eintrag18.Visible = True
         Eintrag18.Focus()
 
-        a = 0
+        fehler = 0
 
     End Sub
 
@@ -123,7 +123,7 @@ Public Class Bruch05
         Loesung5a.Visible = True
         Loesung5a.Focus()
 
-        a = 0
+        fehler = 0
 
     End Sub
 
@@ -134,7 +134,7 @@ Public Class Bruch05
         Eintrag22.Visible = True
         Eintrag22.Focus()
 
-        a = 0
+        fehler = 0
 
     End Sub
 
@@ -145,7 +145,7 @@ Public Class Bruch05
         Loesung7.Visible = True
         Loesung7.Focus()
 
-        a = 0
+        fehler = 0
 
     End Sub
 
@@ -188,7 +188,7 @@ Public Class Bruch05
                 Loesung1.Visible = True
                 Loesung1.Focus()
 
-                a = 1
+                fehler = 1
             End If
         End If
 

@@ -20,7 +20,7 @@ ByVal hWnd As IntPtr, _
 
 
     Private p As Process
-    Private a As Integer
+    Private fehler As Integer
 
     Private Sub Aufgabe51_Click(sender As Object, e As EventArgs) Handles Aufgabe51.Click
         Text1.Text = "   _     1" + vbLf + "0,3 = ----   "
@@ -30,7 +30,7 @@ ByVal hWnd As IntPtr, _
         Aufgabe51.Enabled = False
         Eintrag2.Visible = True
         Eintrag2.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe51a_Click(sender As Object, e As EventArgs) Handles Aufgabe51a.Click
@@ -39,14 +39,14 @@ ByVal hWnd As IntPtr, _
         ' Tasks without an answer box go straight to their solution button.
         Loesung1a.Visible = True
         Loesung1a.Focus()
-        a = 0
+        fehler = 0
     End Sub
     Private Sub Aufgabe51b_Click(sender As Object, e As EventArgs) Handles Aufgabe51b.Click
         Text1b.Text = "   ___     103" + vbLf + "0,927 = -------  "
         Aufgabe51b.Enabled = False
         Eintrag6.Visible = True
         Eintrag6.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe52_Click(sender As Object, e As EventArgs) Handles Aufgabe52.Click
@@ -54,21 +54,21 @@ ByVal hWnd As IntPtr, _
         Aufgabe52.Enabled = False
         Loesung2.Visible = True
         Loesung2.Focus()
-        a = 0
+        fehler = 0
     End Sub
     Private Sub Aufgabe52a_Click(sender As Object, e As EventArgs) Handles Aufgabe52a.Click
         Text52a.Text = "       __     4309" + vbLf + "0,4352 = -------- "
         Aufgabe52a.Enabled = False
         Eintrag10.Visible = True
         Eintrag10.Focus()
-        a = 0
+        fehler = 0
     End Sub
     Private Sub Aufgabe52b_Click(sender As Object, e As EventArgs) Handles Aufgabe52b.Click
         Text2b.Text = "         __    " + vbLf + "0,43252 "
         Aufgabe52b.Enabled = False
         Loesung2b.Visible = True
         Loesung2b.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     Private Sub Aufgabe53_Click(sender As Object, e As EventArgs) Handles Aufgabe53.Click
@@ -77,7 +77,7 @@ ByVal hWnd As IntPtr, _
         Aufgabe53.Enabled = False
         Eintrag13.Visible = True
         Eintrag13.Focus()
-        a = 0
+        fehler = 0
     End Sub
     Private Sub Aufgabe54_Click(sender As Object, e As EventArgs) Handles Aufgabe54.Click
         Text4.Text = "Eine Speicherkarte einer Kamera ist noch halb voll. Nach Aufnahme von 12 Bildern ist noch ein Drittel leer." + vbLf + _
@@ -85,7 +85,7 @@ ByVal hWnd As IntPtr, _
         Aufgabe54.Enabled = False
         Loesung4.Visible = True
         Loesung4.Focus()
-        a = 0
+        fehler = 0
     End Sub
     Private Sub Aufgabe55_Click(sender As Object, e As EventArgs) Handles Aufgabe55.Click
         Text5.Text = "Für den Bau eines Gebäudes werden in 4 Fuhren 17/2  t, 10 3/4  t, 21/5  t und 9 1/2  t Kies angeliefert." + vbLf + _
@@ -96,7 +96,7 @@ ByVal hWnd As IntPtr, _
         Aufgabe55.Enabled = False
         Eintrag17.Visible = True
         Eintrag17.Focus()
-        a = 0
+        fehler = 0
     End Sub
     Private Sub Aufgabe56_Click(sender As Object, e As EventArgs) Handles Aufgabe56.Click
         Text6.Text = "Bei einer Tombola bringen 1/25 aller Lose den Hauptgewinn und 4/15 aller Lose einfache Gewinne, " + vbLf + _
@@ -104,7 +104,7 @@ ByVal hWnd As IntPtr, _
         Aufgabe56.Enabled = False
         Loesung6.Visible = True
         Loesung6.Focus()
-        a = 0
+        fehler = 0
     End Sub
     Private Sub Aufgabe57_Click(sender As Object, e As EventArgs) Handles Aufgabe57.Click
         Text7.Text = "Ein Vater hat 2 Töchter und 2 Söhne. Sein Vermögen von 540 000 € vererbt er zu 1/4 dem älteren Sohn, 1/6 dem jüngeren " + vbLf + _
@@ -112,7 +112,7 @@ ByVal hWnd As IntPtr, _
         Aufgabe57.Enabled = False
         Eintrag23.Visible = True
         Eintrag23.Focus()
-        a = 0
+        fehler = 0
     End Sub
 
     ''' <summary>
@@ -225,7 +225,7 @@ ByVal hWnd As IntPtr, _
                 Eintrag17.ReadOnly = True
                 Loesung5.Visible = True
                 Loesung5.Focus()
-                a = 1
+                fehler = 1
             End If
         End If
     End Sub

@@ -13,7 +13,7 @@ Public Class Bruch07
     ''' <summary>
     ''' Reset to 0 whenever a task is opened; only a wrong answer to task 84 sets it to 1.
     ''' </summary>
-    Private a As Integer
+    Private fehler As Integer
     ''' <summary>
     ''' Disabling the label lets each task be opened only once per page visit.
     ''' </summary>
@@ -25,7 +25,7 @@ Public Class Bruch07
         Aufgabe58.Enabled = False
         Loesung1.Visible = True
         Loesung1.Focus()
-        a = 0
+        fehler = 0
     End Sub
     ''' <summary>
     ''' Answer is 2000: 3 × 500 l = 1500 l, and 1500 ÷ 3/4 = 2000 bottles.
@@ -37,14 +37,14 @@ Public Class Bruch07
         Aufgabe59.Enabled = False
         Eintrag4.Visible = True
         Eintrag4.Focus()
-        a = 0
+        fehler = 0
     End Sub
     Private Sub Aufgabe60_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe60.Click
         Text3.Text = "a) An einer Tankstelle tankt ein Kleinlaster 114 l Kraftstoff. Ein Pkw tankt 2/3 dieser Menge. Wie viel Liter sind das?   " + vbLf + vbLf + "b) Ein Anzug kostet nur noch 3/4 des alten Preises. Bisher kostete er 204 Euro. Wie viel kostet er jetzt?   "
         Aufgabe60.Enabled = False
         Loesung3.Visible = True
         Loesung3.Focus()
-        a = 0
+        fehler = 0
     End Sub
     Private Sub Aufgabe61_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe61.Click
         ' Answer is the numerator of 3/4, since 3/10 ÷ 2/5 = 15/20 = 3/4; the "4" below the dashes
@@ -53,14 +53,14 @@ Public Class Bruch07
         Aufgabe61.Enabled = False
         Eintrag7.Visible = True
         Eintrag7.Focus()
-        a = 0
+        fehler = 0
     End Sub
     Private Sub Aufgabe62_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe62.Click
         Text5.Text = "Für den Kauf eines Computers bekommt ein Junge ein Drittel des Kaufpreises von seinem Onkel, 3/8 von " + vbLf + "seinem Vater, die restlichen 424 € muss er selbst bezahlen." + vbLf + "Wie viel € kostet der neue Computer?                                       "
         Aufgabe62.Enabled = False
         Loesung5.Visible = True
         Loesung5.Focus()
-        a = 0
+        fehler = 0
     End Sub
     Private Sub Aufgabe63_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe63.Click
         ' Answer is the denominator 15: 7/10 remain, 7/10 × 5/21 = 1/6 is eaten, and 7/10 − 1/6 =
@@ -69,14 +69,14 @@ Public Class Bruch07
         Aufgabe63.Enabled = False
         Eintrag11.Visible = True
         Eintrag11.Focus()
-        a = 0
+        fehler = 0
     End Sub
     Private Sub Aufgabe64_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe64.Click
         Text7.Text = "Der afrikanische Kontinent ist zu 3/5 mit Wüsten bedeckt. 5/12 davon ist die Sahara.                          " + vbLf + "Welchen Bruchteil des gesamten Kontinents bedeckt die Sahara?                                     "
         Aufgabe64.Enabled = False
         Loesung7.Visible = True
         Loesung7.Focus()
-        a = 0
+        fehler = 0
     End Sub
     Private Sub Aufgabe65_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe65.Click
         ' Answer is the denominator 6, since 1/2 × 1/3 = 1/6; the "1" above the dashes is the
@@ -85,7 +85,7 @@ Public Class Bruch07
         Aufgabe65.Enabled = False
         Eintrag15.Visible = True
         Eintrag15.Focus()
-        a = 0
+        fehler = 0
     End Sub
     ''' <summary>
     ''' The overview is made visible again before this page closes.
@@ -133,7 +133,7 @@ Public Class Bruch07
 
                 Loesung4.Visible = True
                 Loesung4.Focus()
-                a = 1
+                fehler = 1
             End If
         End If
     End Sub
