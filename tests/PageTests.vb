@@ -138,7 +138,7 @@ Public Class PageTests
 
     ''' <summary>
     ''' A right 45 in Eintrag9 also shows Loesung2a once a wrong answer elsewhere on the page has
-    ''' set the shared flag a.
+    ''' set the shared flag fehler.
     ''' </summary>
     <Fact>
     Public Sub Bruch04RightAnswerAfterAWrongOneShowsSolution()
